@@ -79,6 +79,7 @@ Partial Class frmMain
     Friend WithEvents btnInsertImage As System.Windows.Forms.Button
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents btnClearImage As System.Windows.Forms.Button
+    Friend WithEvents mnuEditInsertImage As System.Windows.Forms.MenuItem
     Friend WithEvents mnuEditClearImage As System.Windows.Forms.MenuItem
     Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
     Friend WithEvents radLeft As System.Windows.Forms.RadioButton
@@ -101,6 +102,7 @@ Partial Class frmMain
         Me.mnuFileSave = New System.Windows.Forms.MenuItem()
         Me.mnuFileExit = New System.Windows.Forms.MenuItem()
         Me.mnuEdit = New System.Windows.Forms.MenuItem()
+        Me.mnuEditInsertImage = New System.Windows.Forms.MenuItem()
         Me.mnuEditClearImage = New System.Windows.Forms.MenuItem()
         Me.mnuEditCopytoClipboard = New System.Windows.Forms.MenuItem()
         Me.mnuEditClear = New System.Windows.Forms.MenuItem()
@@ -217,23 +219,28 @@ Partial Class frmMain
         'mnuEdit
         '
         Me.mnuEdit.Index = 1
-        Me.mnuEdit.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuEditClearImage, Me.mnuEditCopytoClipboard, Me.mnuEditClear})
+        Me.mnuEdit.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuEditInsertImage, Me.mnuEditClearImage, Me.mnuEditCopytoClipboard, Me.mnuEditClear})
         Me.mnuEdit.Text = "&Edit"
+        '
+        'mnuEditInsertImage
+        '
+        Me.mnuEditInsertImage.Index = 0
+        Me.mnuEditInsertImage.Text = "&Insert Image"
         '
         'mnuEditClearImage
         '
-        Me.mnuEditClearImage.Index = 0
+        Me.mnuEditClearImage.Index = 1
         Me.mnuEditClearImage.Text = "Cl&ear Image"
         '
         'mnuEditCopytoClipboard
         '
         Me.mnuEditCopytoClipboard.Enabled = False
-        Me.mnuEditCopytoClipboard.Index = 1
+        Me.mnuEditCopytoClipboard.Index = 2
         Me.mnuEditCopytoClipboard.Text = "&Copy to clipboard"
         '
         'mnuEditClear
         '
-        Me.mnuEditClear.Index = 2
+        Me.mnuEditClear.Index = 3
         Me.mnuEditClear.Text = "C&lear"
         '
         'mnuHelp

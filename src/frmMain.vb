@@ -15,10 +15,10 @@ Public Class frmMain
     Dim strMsg1 As String = "Out of bounds! Try reducing the font size."
 
     Public Class Win32
-        Declare Function BitBlt Lib "gdi32" (ByVal hDestDC As Integer, ByVal x As Integer, ByVal y As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hSrcDC As Integer, ByVal xSrc As Integer, ByVal ySrc As Integer, ByVal dwRop As Integer) As Integer
+        Declare Function BitBlt Lib "gdi32" (ByVal hDestDC As IntPtr, ByVal x As Integer, ByVal y As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hSrcDC As IntPtr, ByVal xSrc As Integer, ByVal ySrc As Integer, ByVal dwRop As Integer) As Integer
 
-        Declare Function GetWindowDC Lib "user32" (ByVal hwnd As Integer) As Integer
-        Declare Function ReleaseDC Lib "user32" (ByVal hwnd As Integer, ByVal hdc As Integer) As Integer
+        Declare Function GetWindowDC Lib "user32" (ByVal hwnd As IntPtr) As IntPtr
+        Declare Function ReleaseDC Lib "user32" (ByVal hwnd As IntPtr, ByVal hdc As IntPtr) As Integer
         ' from WinGDI.H
         Public Const SRCCOPY As Integer = &HCC0020
     End Class
@@ -30,14 +30,14 @@ Public Class frmMain
         ''' copy. The text, background image and picture come out exactly as drawn.
         ''' </summary>
         Public Shared Function CreateBitmap(ByVal Control As Control) As Bitmap
-            Dim hWnd As Integer = Control.Handle.ToInt32()
+            Dim hWnd As IntPtr = Control.Handle
             Dim bitMap As New Bitmap(Control.Width, Control.Height)
             Dim graphics1 As Graphics = Graphics.FromImage(bitMap)
-            Dim hdcSrc As Integer = Win32.GetWindowDC(hWnd)
+            Dim hdcSrc As IntPtr = Win32.GetWindowDC(hWnd)
             ' The HDC taken from the bitmap's Graphics must be released before GDI+ uses the
             ' bitmap again. Both DCs are released only after BitBlt has finished.
             Dim hDC As IntPtr = graphics1.GetHdc()
-            Win32.BitBlt(hDC.ToInt32(), 0, 0, Control.Width, Control.Height, hdcSrc, 0, 0, Win32.SRCCOPY)
+            Win32.BitBlt(hDC, 0, 0, Control.Width, Control.Height, hdcSrc, 0, 0, Win32.SRCCOPY)
             graphics1.ReleaseHdc(hDC)
             Win32.ReleaseDC(hWnd, hdcSrc)
             Return bitMap
@@ -572,7 +572,11 @@ Public Class frmMain
         lblImage.Image = Nothing
     End Sub
 
-    Private Sub mnuEditInsertImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuEditClearImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEditClearImage.Click
+        Call btnClearImage_Click(sender, e)
+    End Sub
+
+    Private Sub mnuEditInsertImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEditInsertImage.Click
         Call btnInsertImage_Click(sender, e)
     End Sub
 
