@@ -40,6 +40,7 @@ Public Class frmMain
             Win32.BitBlt(hDC, 0, 0, Control.Width, Control.Height, hdcSrc, 0, 0, Win32.SRCCOPY)
             graphics1.ReleaseHdc(hDC)
             Win32.ReleaseDC(hWnd, hdcSrc)
+            graphics1.Dispose()
             Return bitMap
         End Function
     End Class
@@ -132,17 +133,21 @@ Public Class frmMain
                 ' highest quality.
                 myEncoderParameters = New EncoderParameters()
                 myEncoderParameters.Param(0) = New EncoderParameter(Encoder.Quality, 100)
-                ' Check the format of the file
-                If Dialog.FileName.EndsWith("bmp") = True Then
+                ' Check the format of the file, in any case. A name with no listed extension, as
+                ' All files allows, is saved as PNG.
+                If Dialog.FileName.ToLower.EndsWith("bmp") = True Then
                     objBitMap.Save(Dialog.FileName, Drawing.Imaging.ImageFormat.Bmp)
-                ElseIf Dialog.FileName.EndsWith("gif") = True Then
-                    objBitMap.Save(Dialog.FileName, Drawing.Imaging.ImageFormat.Png)
-                ElseIf Dialog.FileName.EndsWith("tiff") = True Then
+                ElseIf Dialog.FileName.ToLower.EndsWith("gif") = True Then
+                    objBitMap.Save(Dialog.FileName, Drawing.Imaging.ImageFormat.Gif)
+                ElseIf Dialog.FileName.ToLower.EndsWith("tiff") = True Or Dialog.FileName.ToLower.EndsWith("tif") = True Then
                     objBitMap.Save(Dialog.FileName, Drawing.Imaging.ImageFormat.Tiff)
-                ElseIf Dialog.FileName.EndsWith("jpg") = True Then
+                ElseIf Dialog.FileName.ToLower.EndsWith("jpg") = True Or Dialog.FileName.ToLower.EndsWith("jpeg") = True Then
                     objBitMap.Save(Dialog.FileName, jgpEncoder, myEncoderParameters)
+                Else
+                    objBitMap.Save(Dialog.FileName, Drawing.Imaging.ImageFormat.Png)
                 End If
             End If
+            objBitMap.Dispose()
             ' This also runs when the dialog is cancelled. Only Clear enables the text box again.
             txtInput.Enabled = False
         Catch
@@ -199,7 +204,11 @@ Public Class frmMain
                 radVmode.Checked = True
                 Graphics.FillRectangle(VGrBrush, Rect)
             End If
+            Graphics.Dispose()
+            BDGrBrush.Dispose() : FDGrBrush.Dispose() : HGrBrush.Dispose() : VGrBrush.Dispose()
 
+            ' The bitmap drawn before this one is released once it is replaced.
+            If lblImage.BackgroundImage IsNot Nothing Then lblImage.BackgroundImage.Dispose()
             lblImage.BackgroundImage = BitMap
             txtInput.Focus()
         Else
@@ -239,8 +248,8 @@ Public Class frmMain
     Private Sub txtInput_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInput.TextChanged
         ' The label auto-sizes to its text, so its width is the logo width. This compares the
         ' width left by the previous text against the 740 pixel limit before the new text is
-        ' written.
-        If lblImage.Width < 740 Then
+        ' written. Text shorter than the label's (a deletion or a replacement) is always written.
+        If lblImage.Width < 740 Or Len(txtInput.Text) < Len(lblImage.Text) Then
             lblImage.Text = txtInput.Text   ' Writes text into the label
         Else
             ' 1. Clear the label
@@ -374,8 +383,10 @@ Public Class frmMain
     End Sub
 
     Private Sub hsbFontSize_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles hsbFontSize.Scroll
-        ' The scroll bar runs 1 to 76, and its value is used directly as the size in points.
-        Dim myFont As New Font(lblImage.Font.Name, hsbFontSize.Value, lblImage.Font.Style)
+        ' The scroll bar runs 1 to 76, and its value is used directly as the size in points. The
+        ' bar takes e.NewValue as its Value only after this event.
+        Dim strfont As Font = lblImage.Font
+        Dim myFont As New Font(lblImage.Font.Name, e.NewValue, lblImage.Font.Style)
         lblImage.Font = myFont
         lblFontSize.Text = lblImage.Font.Size.ToString
         If chkApplyGradient.Checked = True Then
@@ -384,9 +395,10 @@ Public Class frmMain
         stbStatusSizeDisplay.Text = lblImage.Width.ToString + "W" + " x " + lblImage.Height.ToString + "H"
         ' Check if resultant image size is greater than 740 pixels
         If lblImage.Width > 740 Then
-            ' 1. Sync the scroll bar with the current font size
-            hsbFontSize.Value = lblImage.Font.Size
-            lblFontSize.Text = hsbFontSize.Value
+            ' 1. Go back to the last font that fit, and sync the scroll bar with it
+            lblImage.Font = strfont
+            e.NewValue = lblImage.Font.Size
+            lblFontSize.Text = e.NewValue
             ' 2. Clear the label
             With lblImage
                 .Text = ""
@@ -474,7 +486,10 @@ Public Class frmMain
         e.DrawFocusRectangle()
 
         ' The text is inset by 1 pixel on each side of the item bounds.
-        e.Graphics.DrawString(cboStr, cboFont, New SolidBrush(e.ForeColor), New RectangleF(CType((e.Bounds.Left + 1), Single), CType((e.Bounds.Top + 1), Single), CType((e.Bounds.Width - 2), Single), CType((e.Bounds.Height - 2), Single)), SF)
+        Dim cboBrush As New SolidBrush(e.ForeColor)
+        e.Graphics.DrawString(cboStr, cboFont, cboBrush, New RectangleF(CType((e.Bounds.Left + 1), Single), CType((e.Bounds.Top + 1), Single), CType((e.Bounds.Width - 2), Single), CType((e.Bounds.Height - 2), Single)), SF)
+        cboBrush.Dispose() : SF.Dispose() : cboFontFam.Dispose()
+        If cboFont IsNot cboFontType.Font Then cboFont.Dispose()
 
         cboStr = Nothing
         cboFont = Nothing
@@ -563,12 +578,16 @@ Public Class frmMain
         NewDialog.Filter = "Jpeg Image (.jpg)|*.jpg|Gif Image (.gif)|*.gif|Bitmap Image (.bmp)|*.bmp|Tiff Image (.tiff)|*.tiff"
 
         If NewDialog.ShowDialog() = DialogResult.OK Then
-            ' Image.FromFile keeps the file open while the image is in use.
+            ' Image.FromFile keeps the file open while the image is in use, so the picture it
+            ' replaces is released.
+            Dim OldImage As Image = lblImage.Image
             lblImage.Image = Image.FromFile(NewDialog.FileName)
+            If OldImage IsNot Nothing Then OldImage.Dispose()
         End If
     End Sub
 
     Private Sub btnClearImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearImage.Click
+        If lblImage.Image IsNot Nothing Then lblImage.Image.Dispose()
         lblImage.Image = Nothing
     End Sub
 

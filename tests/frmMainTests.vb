@@ -26,10 +26,11 @@ Public Class frmMainTests
     End Sub
 
     ''' <summary>
-    ''' Runs a step that opens modal windows and answers each: OK in frmAbout, else closes it.
-    ''' Returns what each window said (a MessageBox's text, else its caption).
+    ''' Runs a step that opens modal windows and answers each: OK in frmAbout, the file name and
+    ''' Save in a file dialog when one is given, else closes it. Returns what each window said (a
+    ''' MessageBox's text, else its caption).
     ''' </summary>
-    Private Shared Function Answer(ByVal action As Action) As List(Of String)
+    Private Shared Function Answer(ByVal action As Action, Optional ByVal fileName As String = Nothing) As List(Of String)
         Dim said As New List(Of String)
         Dim timer As New Timer With {.Interval = 300}
         AddHandler timer.Tick,
@@ -38,7 +39,16 @@ Public Class frmMainTests
                     If Not window.Modal Then Continue For
                     Dim text = window.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                     said.Add(If(text Is Nothing, window.Text, CStr(text.GetValue(window))))
-                    If TypeOf window Is frmAbout Then CType(window, frmAbout).btnOK.PerformClick() Else window.Close()
+                    If TypeOf window Is frmAbout Then
+                        CType(window, frmAbout).btnOK.PerformClick()
+                    ElseIf fileName IsNot Nothing And window.AcceptButton IsNot Nothing Then
+                        For Each box In window.Controls.OfType(Of ComboBox)().Where(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                            box.Text = fileName
+                        Next
+                        window.AcceptButton.PerformClick()
+                    Else
+                        window.Close()
+                    End If
                 Next
             End Sub
         timer.Start()
@@ -63,9 +73,13 @@ Public Class frmMainTests
         Raise(Form.tlbMain, "OnButtonClick", New ToolBarButtonClickEventArgs(button))
     End Sub
 
+    ''' <summary>
+    ''' Moves the font size bar as the bar itself does: Scroll first, then Value takes NewValue.
+    ''' </summary>
     Private Sub Scroll(ByVal size As Integer)
-        Form.hsbFontSize.Value = size
-        Raise(Form.hsbFontSize, "OnScroll", New ScrollEventArgs(ScrollEventType.ThumbPosition, size))
+        Dim e As New ScrollEventArgs(ScrollEventType.ThumbPosition, size)
+        Raise(Form.hsbFontSize, "OnScroll", e)
+        Form.hsbFontSize.Value = e.NewValue
     End Sub
 
     ''' <summary>
@@ -105,6 +119,10 @@ Public Class frmMainTests
     Public Sub Typing_PastTheWidthLimit_TrimsTheTextAndSaysSo()
         Type(StrDup(50, "W"))
         Assert.True(Form.lblImage.Width >= 740)
+        ' Text that replaces a logo over the limit is written as it is.
+        Type("a")
+        Assert.Equal("a", Form.lblImage.Text)
+        Type(StrDup(50, "W"))
         Dim said = Answer(Sub() Type(StrDup(51, "W")))
         Assert.Equal(49, Form.txtInput.Text.Length)
         Assert.Contains("Out of bounds! Try reducing the font size.", said)
@@ -144,12 +162,15 @@ Public Class frmMainTests
     End Sub
 
     <Fact>
-    Public Sub FontSize_PastTheWidthLimit_TrimsTheTextAndSaysSo()
+    Public Sub FontSize_PastTheWidthLimit_RestoresTheSizeTrimsTheTextAndSaysSo()
         Type(StrDup(12, "W"))
         Dim said = Answer(Sub() Scroll(76))
         Assert.Contains("Out of bounds! Try reducing the font size.", said)
         Assert.Equal(10, Form.txtInput.Text.Length)
-        Assert.Equal("76", Form.lblFontSize.Text)
+        Assert.Equal(26, Form.lblImage.Font.Size)
+        Assert.Equal(26, Form.hsbFontSize.Value)
+        Assert.Equal("26", Form.lblFontSize.Text)
+        Assert.True(Form.lblImage.Width <= 740)
     End Sub
 
     <Fact>
@@ -266,6 +287,25 @@ Public Class frmMainTests
         Dim copy As Image = ClipboardImage()
         Assert.True(Brightness(copy, 1, 0) < 0.1)
         Assert.True(Brightness(copy, 1, copy.Height - 1) > 0.9)
+    End Sub
+
+    <Fact>
+    Public Sub Save_WritesTheFormatTheNameAsksFor()
+        Type("Logo")
+        Dim folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+        ' Each name, in any case, and the format its file holds; a name with no listed extension is PNG.
+        Dim names As New Dictionary(Of String, Imaging.ImageFormat) From {
+            {"logo.gif", Imaging.ImageFormat.Gif}, {"LOGO.BMP", Imaging.ImageFormat.Bmp},
+            {"logo.jpeg", Imaging.ImageFormat.Jpeg}, {"logo.png", Imaging.ImageFormat.Png}}
+        For Each name In names
+            Dim path As String = IO.Path.Combine(folder, name.Key)
+            Dim said = Answer(Sub() Form.btnSave.PerformClick(), path)
+            Assert.Equal({"Type in the filename and select the format you want to save the image as."}, said)
+            Using saved As Image = Image.FromFile(path)
+                Assert.Equal(name.Value, saved.RawFormat)
+                Assert.Equal(Form.lblImage.Size, saved.Size)
+            End Using
+        Next
     End Sub
 
     <Fact>
