@@ -133,13 +133,13 @@ Public Class frmMain
                 ' highest quality.
                 myEncoderParameters = New EncoderParameters()
                 myEncoderParameters.Param(0) = New EncoderParameter(Encoder.Quality, 100)
-                ' Check the format of the file, in any case. A name with no listed extension, as
-                ' All files allows, is saved as PNG.
+                ' Check the format of the file; the extension may be upper or lower case. A name
+                ' with no listed extension, as All files allows, is saved as PNG.
                 If Dialog.FileName.ToLower.EndsWith("bmp") = True Then
                     objBitMap.Save(Dialog.FileName, Drawing.Imaging.ImageFormat.Bmp)
                 ElseIf Dialog.FileName.ToLower.EndsWith("gif") = True Then
                     objBitMap.Save(Dialog.FileName, Drawing.Imaging.ImageFormat.Gif)
-                ElseIf Dialog.FileName.ToLower.EndsWith("tiff") = True Or Dialog.FileName.ToLower.EndsWith("tif") = True Then
+                ElseIf Dialog.FileName.ToLower.EndsWith("tiff") = True Then
                     objBitMap.Save(Dialog.FileName, Drawing.Imaging.ImageFormat.Tiff)
                 ElseIf Dialog.FileName.ToLower.EndsWith("jpg") = True Or Dialog.FileName.ToLower.EndsWith("jpeg") = True Then
                     objBitMap.Save(Dialog.FileName, jgpEncoder, myEncoderParameters)
