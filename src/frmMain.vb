@@ -109,14 +109,14 @@ Public Class frmMain
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Dim myImageCodecInfo() As ImageCodecInfo
         Dim codecInfo As ImageCodecInfo
-        Dim jgpEncoder As ImageCodecInfo
+        Dim jpgEncoder As ImageCodecInfo
         Dim myEncoderParameters As EncoderParameters
         Try
             Dim Dialog As New SaveFileDialog
-            ' The JPEG encoder is found by MIME type. If none is installed, jgpEncoder stays
+            ' The JPEG encoder is found by MIME type. If none is installed, jpgEncoder stays
             ' Nothing.
             myImageCodecInfo = ImageCodecInfo.GetImageEncoders()
-            jgpEncoder = Nothing
+            jpgEncoder = Nothing
             ' Create a bitmap to hold the image
             Dim objBitMap As Bitmap = Hardcopy.CreateBitmap(lblImage)
             ' Set the title and filter to the SaveDialog
@@ -126,7 +126,7 @@ Public Class frmMain
             If Dialog.ShowDialog() = DialogResult.OK Then
                 For Each codecInfo In myImageCodecInfo
                     If codecInfo.MimeType = "image/jpeg" Then
-                        jgpEncoder = codecInfo
+                        jpgEncoder = codecInfo
                     End If
                 Next
                 ' A new EncoderParameters has one slot. Quality runs 0 to 100, so 100 requests the
@@ -142,7 +142,7 @@ Public Class frmMain
                 ElseIf Dialog.FileName.ToLower.EndsWith("tiff") = True Then
                     objBitMap.Save(Dialog.FileName, Drawing.Imaging.ImageFormat.Tiff)
                 ElseIf Dialog.FileName.ToLower.EndsWith("jpg") = True Or Dialog.FileName.ToLower.EndsWith("jpeg") = True Then
-                    objBitMap.Save(Dialog.FileName, jgpEncoder, myEncoderParameters)
+                    objBitMap.Save(Dialog.FileName, jpgEncoder, myEncoderParameters)
                 Else
                     objBitMap.Save(Dialog.FileName, Drawing.Imaging.ImageFormat.Png)
                 End If
