@@ -385,7 +385,7 @@ Public Class frmMain
     Private Sub hsbFontSize_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles hsbFontSize.Scroll
         ' The scroll bar runs 1 to 76, and its value is used directly as the size in points. The
         ' bar takes e.NewValue as its Value only after this event.
-        Dim strfont As Font = lblImage.Font
+        Dim lastFont As Font = lblImage.Font
         Dim myFont As New Font(lblImage.Font.Name, e.NewValue, lblImage.Font.Style)
         lblImage.Font = myFont
         lblFontSize.Text = lblImage.Font.Size.ToString
@@ -396,7 +396,7 @@ Public Class frmMain
         ' Check if resultant image size is greater than 740 pixels
         If lblImage.Width > 740 Then
             ' 1. Go back to the last font that fit, and sync the scroll bar with it
-            lblImage.Font = strfont
+            lblImage.Font = lastFont
             e.NewValue = lblImage.Font.Size
             lblFontSize.Text = e.NewValue
             ' 2. Clear the label
@@ -498,11 +498,11 @@ Public Class frmMain
     End Sub
 
     Private Sub cboFontType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboFontType.SelectedIndexChanged
-        Dim strfont As Font
+        Dim lastFont As Font
         Try
             ' Here we will define where to put the data from the "ItemList" box to
             ' convert to a form that can be accepted by "lblImage.Font.Name"
-            strfont = lblImage.Font
+            lastFont = lblImage.Font
             ' The size comes from the scroll bar, not the current font, so a family change keeps
             ' the chosen size.
             Dim nFont As New Font(cboFontType.Text, hsbFontSize.Value, lblImage.Font.Style)
@@ -514,9 +514,9 @@ Public Class frmMain
                 With lblImage
                     .Text = ""
                     ' 2. Go back to original font (last font that didn't exceed 740 pixels)
-                    .Font = strfont
+                    .Font = lastFont
                 End With
-                cboFontType.Text = strfont.Name
+                cboFontType.Text = lastFont.Name
                 ' 3. Remove the last characters
                 txtInput.Text = Mid(txtInput.Text, 1, (Len(txtInput.Text) - 2))
                 MessageBox.Show(strMsg1, "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -536,9 +536,7 @@ Public Class frmMain
         Catch
             ' Give an error message if the font is unsupported
             MessageBox.Show(strMsg, "Font Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            Dim stfont As Font
-            stfont = lblImage.Font
-            cboFontType.Text = stfont.Name
+            cboFontType.Text = lblImage.Font.Name
         End Try
     End Sub
 
