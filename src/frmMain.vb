@@ -32,15 +32,15 @@ Public Class frmMain
         Public Shared Function CreateBitmap(ByVal Control As Control) As Bitmap
             Dim hWnd As IntPtr = Control.Handle
             Dim bitMap As New Bitmap(Control.Width, Control.Height)
-            Dim graphics1 As Graphics = Graphics.FromImage(bitMap)
+            Dim bmpGraphics As Graphics = Graphics.FromImage(bitMap)
             Dim hdcSrc As IntPtr = Win32.GetWindowDC(hWnd)
             ' The HDC taken from the bitmap's Graphics must be released before GDI+ uses the
             ' bitmap again. Both DCs are released only after BitBlt has finished.
-            Dim hDC As IntPtr = graphics1.GetHdc()
+            Dim hDC As IntPtr = bmpGraphics.GetHdc()
             Win32.BitBlt(hDC, 0, 0, Control.Width, Control.Height, hdcSrc, 0, 0, Win32.SRCCOPY)
-            graphics1.ReleaseHdc(hDC)
+            bmpGraphics.ReleaseHdc(hDC)
             Win32.ReleaseDC(hWnd, hdcSrc)
-            graphics1.Dispose()
+            bmpGraphics.Dispose()
             Return bitMap
         End Function
     End Class
