@@ -487,7 +487,7 @@ Public Class frmMain
 
         ' The text is inset by 1 pixel on each side of the item bounds.
         Dim cboBrush As New SolidBrush(e.ForeColor)
-        e.Graphics.DrawString(cboStr, cboFont, cboBrush, New RectangleF(CType((e.Bounds.Left + 1), Single), CType((e.Bounds.Top + 1), Single), CType((e.Bounds.Width - 2), Single), CType((e.Bounds.Height - 2), Single)), SF)
+        e.Graphics.DrawString(cboStr, cboFont, cboBrush, New RectangleF(e.Bounds.Left + 1, e.Bounds.Top + 1, e.Bounds.Width - 2, e.Bounds.Height - 2), SF)
         cboBrush.Dispose() : SF.Dispose() : cboFontFam.Dispose()
         If cboFont IsNot cboFontType.Font Then cboFont.Dispose()
 
