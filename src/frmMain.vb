@@ -11,8 +11,8 @@ Public Class frmMain
     ''' One About form is kept and shown modally each time.
     ''' </summary>
     Dim frmAbout As New frmAbout
-    Dim strMsg As String = "This Font or Property is not supported."
-    Dim strMsg1 As String = "Out of bounds! Try reducing the font size."
+    Dim strFontMsg As String = "This Font or Property is not supported."
+    Dim strBoundsMsg As String = "Out of bounds! Try reducing the font size."
 
     Public Class Win32
         Declare Function BitBlt Lib "gdi32" (ByVal hDestDC As IntPtr, ByVal x As Integer, ByVal y As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hSrcDC As IntPtr, ByVal xSrc As Integer, ByVal ySrc As Integer, ByVal dwRop As Integer) As Integer
@@ -258,7 +258,7 @@ Public Class frmMain
             End With
             ' 2. Remove the last characters
             txtInput.Text = Mid(txtInput.Text, 1, (Len(txtInput.Text) - 2))
-            MessageBox.Show(strMsg1, "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(strBoundsMsg, "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
             hsbFontSize.Focus()
         End If
         ' Only an empty label leaves the buttons alone. Clear is the path that disables them
@@ -314,7 +314,7 @@ Public Class frmMain
                         Call chkApplyGradient_CheckedChanged(sender, e) 'Calls this event of the
                     End If                                              ' chkApplyGradient entire proc.
                 Catch
-                    MessageBox.Show(strMsg, "Font Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(strFontMsg, "Font Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     cboFontType.Text = lblImage.Font.Name
                 End Try
             Case 5 ' italic
@@ -327,7 +327,7 @@ Public Class frmMain
                         Call chkApplyGradient_CheckedChanged(sender, e) 'Calls this event of the
                     End If                                              ' chkApplyGradient entire proc.
                 Catch
-                    MessageBox.Show(strMsg, "Font Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(strFontMsg, "Font Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     cboFontType.Text = lblImage.Font.Name
                 End Try
 
@@ -341,7 +341,7 @@ Public Class frmMain
                         Call chkApplyGradient_CheckedChanged(sender, e) 'Calls this event of the
                     End If                                              ' chkApplyGradient entire proc.
                 Catch
-                    MessageBox.Show(strMsg, "Font Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(strFontMsg, "Font Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     cboFontType.Text = lblImage.Font.Name
                 End Try
             Case 7 ' strike
@@ -354,7 +354,7 @@ Public Class frmMain
                         Call chkApplyGradient_CheckedChanged(sender, e) 'Calls this event of the
                     End If                                              ' chkApplyGradient entire proc.
                 Catch
-                    MessageBox.Show(strMsg, "Font Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(strFontMsg, "Font Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     cboFontType.Text = lblImage.Font.Name
                 End Try
         End Select
@@ -405,7 +405,7 @@ Public Class frmMain
             End With
             ' 3. Remove the last characters
             txtInput.Text = Mid(txtInput.Text, 1, (Len(txtInput.Text) - 2))
-            MessageBox.Show(strMsg1, "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(strBoundsMsg, "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
             hsbFontSize.Focus()
         End If
     End Sub
@@ -519,7 +519,7 @@ Public Class frmMain
                 cboFontType.Text = lastFont.Name
                 ' 3. Remove the last characters
                 txtInput.Text = Mid(txtInput.Text, 1, (Len(txtInput.Text) - 2))
-                MessageBox.Show(strMsg1, "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show(strBoundsMsg, "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 hsbFontSize.Focus()
             End If
             ' After a restore the font may differ from the one just tried, so the scroll bar and
@@ -535,7 +535,7 @@ Public Class frmMain
             stbStatusSizeDisplay.Text = lblImage.Width.ToString + "W" + " x " + lblImage.Height.ToString + "H"
         Catch
             ' Give an error message if the font is unsupported
-            MessageBox.Show(strMsg, "Font Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(strFontMsg, "Font Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
             cboFontType.Text = lblImage.Font.Name
         End Try
     End Sub
